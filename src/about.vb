@@ -1,0 +1,6 @@
+Public Class about
+
+    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
+        Me.Close()
+    End Sub
+End Class
