@@ -120,15 +120,15 @@ Public Class classic
         If datei.ShowDialog = Windows.Forms.DialogResult.OK Then
             pfad = datei.FileName
             TextBoxPfad.Text = pfad
-            Dim br As New BinaryReader(datei.OpenFile, System.Text.Encoding.Default)
+            Using br As New BinaryReader(datei.OpenFile, System.Text.Encoding.Default)
 
-            br.BaseStream.Position = 2696
-            TextBoxClassicTeams.Text = br.ReadByte()
+                br.BaseStream.Position = 2696
+                TextBoxClassicTeams.Text = br.ReadByte()
 
-            br.BaseStream.Position = 33168
-            TextBoxClassicPlayer.Text = br.ReadByte()
+                br.BaseStream.Position = 33168
+                TextBoxClassicPlayer.Text = br.ReadByte()
 
-            br.Close()
+            End Using
 
             ComboBoxClassicPlayer.Enabled = True
             ComboBoxClassicTeams.Enabled = True
