@@ -22,7 +22,7 @@ Public Class classic
         Application.Exit()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
+    Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
         Dim fs, fs2 As FileStream
         Dim Input() As Byte
         Dim ziel, Ziel2 As Integer
@@ -109,7 +109,7 @@ Public Class classic
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpen.Click
+    Private Sub ButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpen.Click
         Dim datei As New OpenFileDialog
         Dim pfad As String
 
