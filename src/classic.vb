@@ -33,14 +33,14 @@ Public Class classic
         ' All seven bytes from 2696 to 2702 get the same value, although opening the file reads
         ' only the first of them.
         For loopI = 0 To 6
-            bw.BaseStream.Position = 2696 + loopI * 1
+            bw.BaseStream.Position = 2696 + loopI
             Dim Classic_Teams As Byte = TextBoxClassicTeams.Text
             bw.Write(Classic_Teams)
         Next
 
         ' All forty bytes from 33168 to 33207 get the same value.
         For loopY = 0 To 39
-            bw.BaseStream.Position = 33168 + loopY * 1
+            bw.BaseStream.Position = 33168 + loopY
             Dim Classic_Player As Byte = TextBoxClassicPlayer.Text
             bw.Write(Classic_Player)
         Next
@@ -49,7 +49,7 @@ Public Class classic
 
         ' The file is read back only after the writer is closed, so the new option bytes are
         ' included in the checksum.
-        Input = My.Computer.FileSystem.ReadAllBytes(TextBoxPfad.Text.ToString)
+        Input = My.Computer.FileSystem.ReadAllBytes(TextBoxPfad.Text)
 
         Dim myCRC32 As New CRC32
         Dim strHash As String
@@ -99,7 +99,7 @@ Public Class classic
             Ziel2 = Ziel2 + 1
         Loop
 
-        fs2 = New FileStream(TextBoxPfad.Text.ToString, FileMode.OpenOrCreate)
+        fs2 = New FileStream(TextBoxPfad.Text, FileMode.OpenOrCreate)
         fs2.Write(Input, 0, Input.Length)
         fs2.Close()
 
@@ -111,15 +111,13 @@ Public Class classic
 
     Private Sub ButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpen.Click
         Dim datei As New OpenFileDialog
-        Dim pfad As String
 
         datei.Filter = "Bin-File (PES2010_OPTION.bin)|*.bin"
         datei.FileName = "PES2010_OPTION.bin"
         datei.Title = "Datei Öffnen"
 
         If datei.ShowDialog = Windows.Forms.DialogResult.OK Then
-            pfad = datei.FileName
-            TextBoxPfad.Text = pfad
+            TextBoxPfad.Text = datei.FileName
             Using br As New BinaryReader(datei.OpenFile, System.Text.Encoding.Default)
 
                 br.BaseStream.Position = 2696
